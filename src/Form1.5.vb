@@ -312,9 +312,6 @@ Partial Public Class Form1
     End Sub
 
     Sub rsr232_Send_Fist()
-        ' While this is set, 0x00 bytes received from the port are dropped. RSR232_Exit turns it
-        ' off again.
-        SerialPort1.DiscardNull = True
         publicva.Rsr232SendBuffe(0) = &H2
         publicva.Rsr232SendBuffe(1) = &H4C    'L
         publicva.Rsr232SendBuffe(2) = &H52

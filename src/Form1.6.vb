@@ -260,7 +260,6 @@ Partial Public Class Form1
             Select Case RSR232Stact
                 ' In state 0 nothing has been answered yet, so the next port in the list is tried.
                 Case 0
-                    SerialPort1.DiscardNull = True                          '发送是否丢弃Null
                     ' PortName cannot be changed on an open SerialPort, so the port is closed
                     ' first. The pause and DoEvents give pending traffic and UI events a chance to
                     ' finish.

@@ -6,8 +6,6 @@ Imports System.ComponentModel
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Public Delegate Sub DelegateForm(ByVal name As String)
-
     ''' <summary>
     ''' Each power-level handler below works the same way. It sends only during a "PowDebug" session
     ''' in state 4. It marks its own label red and the other eight black, stores the new value in

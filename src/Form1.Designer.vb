@@ -722,7 +722,6 @@ Partial Class Form1
         '
         'SerialPort1
         '
-        Me.SerialPort1.DiscardNull = True
         Me.SerialPort1.DtrEnable = True
         Me.SerialPort1.RtsEnable = True
         '

@@ -259,6 +259,237 @@ Partial Public Class Form1
         sw.Close()
     End Sub
 
+    ''' <summary>
+    ''' Reads back what WriteLine_Text wrote, line by line in the same order. "语言" reads the
+    ''' language code (and throws when the file is absent), "信道表" the table kept across a
+    ''' language switch, any other name a .dac file. Option columns come back by item index, so
+    ''' they show in the current language.
+    ''' </summary>
+    Sub ReadLine_Text(ByVal File_Name As String)
+        Dim Add As Integer
+        Dim Channel As Integer
+        Dim Item As Integer
+        Dim Line(11) As String
+        Dim sr As StreamReader
+        If File_Name = "信道表" Then
+            sr = File.OpenText(Application.StartupPath & "\信道表")
+        ElseIf File_Name = "语言" Then
+            publicva.Language = System.IO.File.ReadAllText(Application.StartupPath & ("语言"))
+            Exit Sub
+        Else
+            sr = New StreamReader(File_Name)
+        End If
+
+        For Add = 0 To CHANNELNUMBEL - 1
+            For Item = 0 To 11
+                Line(Item) = sr.ReadLine()
+            Next
+            If "" = Line(0) And "" = Line(1) Then
+                Channel_Nop(Add)
+            Else
+                DataGridView1.Item("Column接收频率", Add).Value = Line(0)
+                DataGridView1.Item("Column发射频率", Add).Value = Line(1)
+                ' A tone saved under another language's off word is item 0 here.
+                For Item = 2 To 3
+                    If Line(Item) = "OFF" Or Line(Item) = "关" Or Line(Item) = "關" Then
+                        Line(Item) = Column亚音频解码.Items(0)
+                    End If
+                Next
+                DataGridView1.Item("Column亚音频解码", Add).Value = CTCSSConfig(Line(2))
+                DataGridView1.Item("Column亚音频编码", Add).Value = CTCSSConfig(Line(3))
+                DataGridView1.Item("Column繁忙禁发", Add).Value = Me.Column繁忙禁发.Items(Line(4))
+                DataGridView1.Item("Column宽窄带", Add).Value = Me.Column宽窄带.Items(Line(5))
+                DataGridView1.Item("Column发射功率", Add).Value = Me.Column发射功率.Items(Line(6))
+                DataGridView1.Item("Column扫描添加", Add).Value = Me.Column扫描添加.Items(Line(7))
+                DataGridView1.Item("Column扰频", Add).Value = Me.Column扰频.Items(Line(8))
+                DataGridView1.Item("Column压扩", Add).Value = Me.Column压扩.Items(Line(9))
+                DataGridView1.Item("ColumnDTMF", Add).Value = Me.ColumnDTMF.Items(Line(10))
+                DataGridView1.Item("Column静噪模式", Add).Value = Me.Column静噪模式.Items(Line(11))
+            End If
+        Next
+        TextBox发射开始码.Text = sr.ReadLine()
+        TextBox写频密码.Text = sr.ReadLine()
+        CheckBox按键音.Checked = sr.ReadLine()
+        CheckBox省电.Checked = sr.ReadLine()
+        ComboBox语音报号.SelectedIndex = sr.ReadLine()
+        ComboBoxPTT_ID_MODE.SelectedIndex = sr.ReadLine()
+        ComboBox扫描恢复.SelectedIndex = sr.ReadLine()
+        ComboBox静噪等级.SelectedIndex = sr.ReadLine()
+        ComboBox侧键1短按.SelectedIndex = sr.ReadLine()
+        ComboBox超时禁发.SelectedIndex = sr.ReadLine()
+        ComboBox声控增益.SelectedIndex = sr.ReadLine()
+        ComboBox侧键2短按.SelectedIndex = sr.ReadLine()
+        ComboBox优先信道.SelectedIndex = sr.ReadLine()
+        ComboBox声控延时时间.SelectedIndex = sr.ReadLine()
+        ComboBox侧键1长按.SelectedIndex = sr.ReadLine()
+        ComboBox侧键2长按.SelectedIndex = sr.ReadLine()
+        ComboBox机型.SelectedIndex = sr.ReadLine()
+        TextBox发射结束码.Text = sr.ReadLine()
+
+        NumericUpDownLP_LF.Value = sr.ReadLine()
+        NumericUpDownLP_MF.Value = sr.ReadLine()
+        NumericUpDownLP_HF.Value = sr.ReadLine()
+        NumericUpDownMP_LF.Value = sr.ReadLine()
+        NumericUpDownMP_MF.Value = sr.ReadLine()
+        NumericUpDownMP_HF.Value = sr.ReadLine()
+        NumericUpDownHP_LF.Value = sr.ReadLine()
+        NumericUpDownHP_MF.Value = sr.ReadLine()
+        NumericUpDownHP_HF.Value = sr.ReadLine()
+
+        ToolStripStatusLabel最后编程日期.Text = sr.ReadLine()
+        CheckBox声控开关.Checked = sr.ReadLine()
+        CheckBox信道播报.Checked = sr.ReadLine()
+        CheckBox自动联系.Checked = sr.ReadLine()
+        ComboBox尾音消除.SelectedIndex = sr.ReadLine()
+        ComboBox紧急呼叫开关.SelectedIndex = sr.ReadLine()
+        ComboBox自动联系身份.SelectedIndex = sr.ReadLine()
+        CheckBox拒绝紧急报警.Checked = sr.ReadLine()
+        CheckBox开机提示音.Checked = sr.ReadLine()
+        CheckBox1750.Checked = sr.ReadLine()
+        ComboBox1750信令.SelectedIndex = sr.ReadLine()
+        CheckBox耳语.Checked = sr.ReadLine()
+        ComboBox主机发码间隔.SelectedIndex = sr.ReadLine()
+        ComboBox从机超时时间.SelectedIndex = sr.ReadLine()
+        ComboBox从机报警间隔.SelectedIndex = sr.ReadLine()
+        ToolStripStatusLabel频率范围.Text = sr.ReadLine()
+        CheckBox侧音.Checked = sr.ReadLine()
+        ComboBox双音码延时时间.SelectedIndex = sr.ReadLine()
+        ComboBox双音码静音时间.SelectedIndex = sr.ReadLine()
+        ComboBox首位码延时时间.SelectedIndex = sr.ReadLine()
+        ComboBox预载波时间.SelectedIndex = sr.ReadLine()
+        ComboBox特殊码延时.SelectedIndex = sr.ReadLine()
+        ComboBoxPTTID.SelectedIndex = sr.ReadLine()
+        ComboBox组码.SelectedIndex = sr.ReadLine()
+        ComboBox自动复位时间.SelectedIndex = sr.ReadLine()
+        CheckBox发送ANI.Checked = sr.ReadLine()
+        ComboBoxDTMF工作状态.SelectedIndex = sr.ReadLine()
+        ToolStripStatusLabel版本.Text = sr.ReadLine()
+        ToolStripStatusLabel序列号.Text = sr.ReadLine()
+
+
+        Channel = 0
+        While (Channel <= 15)
+            DataGridView2.Item("Column别名", Channel).Value = sr.ReadLine()
+            DataGridView2.Item("ColumnDTMF码", Channel).Value = sr.ReadLine()
+            Channel = Channel + 1
+        End While
+
+        TextBox低频率.Text = sr.ReadLine()
+        TextBox低频率高功率.Text = sr.ReadLine()
+        TextBox低频率中功率.Text = sr.ReadLine()
+        TextBox低频率低功率.Text = sr.ReadLine()
+        TextBox13.Text = sr.ReadLine()
+
+        TextBox中频率.Text = sr.ReadLine()
+        TextBox中频率高功率.Text = sr.ReadLine()
+        TextBox中频率中功率.Text = sr.ReadLine()
+        TextBox中频率低功率.Text = sr.ReadLine()
+        TextBox12.Text = sr.ReadLine()
+
+        TextBox高频率.Text = sr.ReadLine()
+        TextBox高频率高功率.Text = sr.ReadLine()
+        TextBox高频率中功率.Text = sr.ReadLine()
+        TextBox高频率低功率.Text = sr.ReadLine()
+        TextBox11.Text = sr.ReadLine()
+
+        TextBox4.Text = sr.ReadLine()
+        TextBox3.Text = sr.ReadLine()
+        TextBox2.Text = sr.ReadLine()
+        TextBox1.Text = sr.ReadLine()
+
+        TextBox10.Text = sr.ReadLine()
+
+        TextBox5.Text = sr.ReadLine()
+        TextBox8.Text = sr.ReadLine()
+        TextBox7.Text = sr.ReadLine()
+        TextBox6.Text = sr.ReadLine()
+
+        TextBox9.Text = sr.ReadLine()
+
+        TextBox调试静噪等级1级.Text = sr.ReadLine()
+        TextBox调试静噪等级9级.Text = sr.ReadLine()
+        TextBox调试VOX等级1级.Text = sr.ReadLine()
+        TextBox调试VOX等级9级.Text = sr.ReadLine()
+
+        TextBox待机低压.Text = sr.ReadLine()
+        TextBox待机1级.Text = sr.ReadLine()
+        TextBox待机2级.Text = sr.ReadLine()
+        TextBox发射低压.Text = sr.ReadLine()
+        TextBox发射1级.Text = sr.ReadLine()
+        TextBox发射2级.Text = sr.ReadLine()
+        TextBox发射最高电压.Text = sr.ReadLine()
+
+        TextBox宽频偏.Text = sr.ReadLine()
+        TextBox宽4095MHZ频偏.Text = sr.ReadLine()
+        TextBox宽4550MHZ频偏.Text = sr.ReadLine()
+        TextBox窄频偏.Text = sr.ReadLine()
+        TextBox窄4095MHZ频偏.Text = sr.ReadLine()
+        TextBox窄4550MHZ频偏.Text = sr.ReadLine()
+        TextBox宽DTMF幅度.Text = sr.ReadLine()
+        TextBox窄DTMF幅度.Text = sr.ReadLine()
+        TextBox宽1750幅度.Text = sr.ReadLine()
+        TextBox窄1750幅度.Text = sr.ReadLine()
+        TextBox宽CTC频偏.Text = sr.ReadLine()
+        TextBox窄CTC频偏.Text = sr.ReadLine()
+        TextBox宽DCS频偏.Text = sr.ReadLine()
+        TextBox窄DCS频偏.Text = sr.ReadLine()
+        TextBox晶体偏差.Text = sr.ReadLine()
+        CheckBox启用调试模式.Checked = sr.ReadLine()
+        CheckBox启用读SQL数据.Checked = sr.ReadLine()
+        CheckBox整机快捷键.Checked = sr.ReadLine()
+        CheckBox写频快捷键Alt.Checked = sr.ReadLine()
+        NumericUpDown_pow_gain.Value = sr.ReadLine()
+        NumericUpDown_pga_gain.Value = sr.ReadLine()
+        NumericUpDown_gain_tx.Value = sr.ReadLine()
+        NumericUpDown_voice_gain_tx.Value = sr.ReadLine()
+        NumericUpDown_40H.Value = sr.ReadLine()
+        NumericUpDown_voice_gain_rx.Value = sr.ReadLine()
+        CheckBox_41H_14BIT.Checked = sr.ReadLine()
+
+        NumericUpDown_SQL1_49H_OPEN.Value = sr.ReadLine()
+        NumericUpDown_SQL1_49H_SHUT.Value = sr.ReadLine()
+        NumericUpDown_SQL1_NOISE_OPEN.Value = sr.ReadLine()
+        NumericUpDown_SQL1_NOISE_SHUT.Value = sr.ReadLine()
+        NumericUpDown_SQL9_49H_OPEN.Value = sr.ReadLine()
+        NumericUpDown_SQL9_49H_SHUT.Value = sr.ReadLine()
+        NumericUpDown_SQL9_NOISE_OPEN.Value = sr.ReadLine()
+        NumericUpDown_SQL9_NOISE_SHUT.Value = sr.ReadLine()
+
+        NumericUpDown_SQL1_49H_OPEN_N.Value = sr.ReadLine()
+        NumericUpDown_SQL1_49H_SHUT_N.Value = sr.ReadLine()
+        NumericUpDown_SQL1_NOISE_OPEN_N.Value = sr.ReadLine()
+        NumericUpDown_SQL1_NOISE_SHUT_N.Value = sr.ReadLine()
+        NumericUpDown_SQL9_49H_OPEN_N.Value = sr.ReadLine()
+        NumericUpDown_SQL9_49H_SHUT_N.Value = sr.ReadLine()
+        NumericUpDown_SQL9_NOISE_OPEN_N.Value = sr.ReadLine()
+        NumericUpDown_SQL9_NOISE_SHUT_N.Value = sr.ReadLine()
+
+        CheckBoxsq_fm_modu_w.Checked = sr.ReadLine()
+        CheckBoxsq_pkdet_w.Checked = sr.ReadLine()
+        NumericUpDownpkdet_th_h_w.Value = sr.ReadLine()
+        NumericUpDownpkdet_th_l_w.Value = sr.ReadLine()
+        NumericUpDownrssi3_th_h_w.Value = sr.ReadLine()
+        NumericUpDownrssi3_th_l_w.Value = sr.ReadLine()
+        NumericUpDownnoise2_th_h_w.Value = sr.ReadLine()
+        NumericUpDownnnoise2_th_l_w.Value = sr.ReadLine()
+        NumericUpDownmodu_th_h_w.Value = sr.ReadLine()
+        NumericUpDownwnmodu_th_l_w.Value = sr.ReadLine()
+
+        CheckBoxsq_fm_modu_n.Checked = sr.ReadLine()
+        CheckBoxsq_pkdet_n.Checked = sr.ReadLine()
+        NumericUpDownpkdet_th_h_n.Value = sr.ReadLine()
+        NumericUpDownpkdet_th_l_n.Value = sr.ReadLine()
+        NumericUpDownrssi3_th_h_n.Value = sr.ReadLine()
+        NumericUpDownrssi3_th_l_n.Value = sr.ReadLine()
+        NumericUpDownnoise2_th_h_n.Value = sr.ReadLine()
+        NumericUpDownnnoise2_th_l_n.Value = sr.ReadLine()
+        NumericUpDownmodu_th_h_n.Value = sr.ReadLine()
+        NumericUpDownwnmodu_th_l_n.Value = sr.ReadLine()
+        ComboBox侧键3短按.SelectedIndex = sr.ReadLine()
+        ComboBox侧键3长按.SelectedIndex = sr.ReadLine()
+        sr.Close()
+    End Sub
+
     Public Sub RSR232_Start(ByVal com As Byte, ByVal page As Byte, ByVal add As Byte)
         Dim MS As String
         ' Cleared first and set True only when the port cannot be opened, so it reports only this

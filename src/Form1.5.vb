@@ -542,6 +542,83 @@ Partial Public Class Form1
         rsr232_Send_Fist()
     End Sub
 
+    ''' <summary>
+    ''' The receive side, polled from Timer1_Tick (Mono never raises DataReceived). It gathers the
+    ''' awaited answer in Rsr232ReceivedBuffe: one ACK byte (&amp;H06) in states 0 and 1 and after a
+    ''' 'W' block, the echoed header and RSR232ByteJS data bytes after an 'R' request. A complete
+    ''' answer reloads RSR232Time and sends what comes next. State 4 (power tuning) keeps the buffer.
+    ''' </summary>
+    Sub RSR232_Receive()
+        Dim need As Integer = 1
+        Dim pos As Integer = publicva.RSR232Page * 256 + publicva.RSR232Add
+        If publicva.RSR232Stact = 4 Then Exit Sub
+        If publicva.RSR232Stact = 2 And publicva.RSR232Com = &H52 Then need = publicva.RSR232ByteJS + 4
+        Do While publicva.UART_RX_Index < need AndAlso SerialPort1.BytesToRead > 0
+            publicva.UART_RX_Index += SerialPort1.Read(publicva.Rsr232ReceivedBuffe, publicva.UART_RX_Index, need - publicva.UART_RX_Index)
+            ' What does not start with the awaited first byte is dropped.
+            If publicva.Rsr232ReceivedBuffe(0) <> If(need = 1, &H6, &H52) Then publicva.UART_RX_Index = 0
+        Loop
+        If publicva.UART_RX_Index < need Then Exit Sub
+        publicva.UART_RX_Index = 0
+        publicva.RSR232Time = publicva.RSR232_DELAY
+        Select Case publicva.RSR232Stact
+            Case 0  ' handshake answered: send the password; a wrong one gets no answer
+                publicva.F_UART_RX_Stact0 = True
+                PutParrword(publicva.UARTParrword, publicva.Rsr232SendBuffe, 0)
+                SerialPort1.Write(publicva.Rsr232SendBuffe, 0, 8)
+                publicva.RSR232Stact = 1
+            Case 1  ' password accepted: first block
+                ' The power block is read as one frame of 10 data bytes, so the tuning handlers
+                ' can send it back with their code in byte 13.
+                If publicva.UARTComString = "PowDebug" Then publicva.RSR232ByteJS = 10
+                publicva.RSR232Stact = 2
+                RSR232_SendBlock()
+            Case 2  ' block answered
+                If publicva.RSR232Com = &H52 Then
+                    Array.Copy(publicva.Rsr232ReceivedBuffe, 4, publicva.Channel_Data_Byte, pos, publicva.RSR232ByteJS)
+                    If publicva.UARTComString = "PowDebug" Then
+                        publicva.F_PowMsg = True
+                        publicva.RSR232Stact = 4
+                        Exit Sub
+                    End If
+                    GetAddress("读频")
+                Else
+                    GetAddress("写频")
+                End If
+                publicva.JianDouValue += publicva.RSR232ByteJS
+                If Not publicva.F_RSR232_End Then RSR232_SendBlock()
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Sends the request for the current block: command, page, address, length and, for 'W', the
+    ''' block's bytes from Channel_Data_Byte. The password change's block at C_CHSaveTabAddress
+    ''' carries UARTNewParrword.
+    ''' </summary>
+    Sub RSR232_SendBlock()
+        Dim pos As Integer = publicva.RSR232Page * 256 + publicva.RSR232Add
+        Dim n As Integer = 4
+        If pos = publicva.C_CHSaveTabAddress Then PutParrword(publicva.UARTNewParrword, publicva.Channel_Data_Byte, pos)
+        publicva.Rsr232SendBuffe(0) = publicva.RSR232Com
+        publicva.Rsr232SendBuffe(1) = publicva.RSR232Page
+        publicva.Rsr232SendBuffe(2) = publicva.RSR232Add
+        publicva.Rsr232SendBuffe(3) = publicva.RSR232ByteJS
+        If publicva.RSR232Com = &H57 Then
+            Array.Copy(publicva.Channel_Data_Byte, pos, publicva.Rsr232SendBuffe, 4, publicva.RSR232ByteJS)
+            n += publicva.RSR232ByteJS
+        End If
+        SerialPort1.Write(publicva.Rsr232SendBuffe, 0, n)
+    End Sub
+
+    ''' <summary>
+    ''' A password as the radio keeps it: 8 bytes, one per character, the rest &amp;HFF.
+    ''' </summary>
+    Sub PutParrword(ByVal s As String, ByVal buf() As Byte, ByVal pos As Integer)
+        For i As Integer = 0 To 7
+            If i < Len(s) Then buf(pos + i) = AscW(s(i)) And &HFF Else buf(pos + i) = &HFF
+        Next
+    End Sub
+
     Sub rsr232_Send_Fist()
         publicva.Rsr232SendBuffe(0) = &H2
         publicva.Rsr232SendBuffe(1) = &H4C    'L

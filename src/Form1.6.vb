@@ -293,6 +293,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
+        RSR232_Receive()
         Select Case RSR232Stact
             Case 0
 

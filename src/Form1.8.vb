@@ -236,9 +236,10 @@ Partial Public Class Form1
     ''修改  写频保存
     Private Sub Button修改_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button修改.Click
         F_Debugging = False
-        ' Unlike the parameter read and write buttons, this leaves F_DebuggingType and
-        ' UARTComString at whatever they were last set to.
+        ' Unlike the parameter read and write buttons, this leaves F_DebuggingType at whatever it
+        ' was last set to. "Write" makes the end of the job close the dialog like a write.
         UARTCom = &H82      '指定写频模式为写入
+        UARTComString = "Write"
         DataGridView1.EndEdit()
         DataGridView2.EndEdit()
         写频提示框.ShowDialog()

@@ -1,0 +1,136 @@
+Public Class MainWindowTests
+
+    ' Disposes the default instance, as closing the program does, and lets the next MainForm()
+    ' start a new one with the language the program has at start.
+    Private Shared Function Restart() As Form1
+        Global.JALRADOR.My.MyProject.Forms.Form1 = Nothing
+        publicva.Language = "en"
+        Return MainForm()
+    End Function
+
+    <Fact>
+    Sub Starts_with_sixteen_channels_and_the_first_model()
+        Dim f As Form1 = MainForm()
+        Assert.Equal(16, f.DataGridView1.RowCount)
+        Assert.Equal(0, f.ComboBox机型.SelectedIndex)
+        Assert.Equal("400-475MHz", f.ComboBox机型.Text)
+    End Sub
+
+    <Fact>
+    Sub Every_option_list_is_filled()
+        Dim f As Form1 = MainForm()
+        Dim boxes As New List(Of ComboBox)
+        Dim walk As Action(Of Control) = Sub(c)
+                                             For Each child As Control In c.Controls
+                                                 If TypeOf child Is ComboBox Then boxes.Add(child)
+                                                 walk(child)
+                                             Next
+                                         End Sub
+        walk(f)
+        For Each tab As TabPage In {f.TabPage3, f.TabPage5, f.TabPage6}
+            walk(tab)
+        Next
+        Assert.NotEmpty(boxes)
+        For Each box In boxes
+            Assert.True(box.Items.Count > 0, box.Name)
+            For Each item In box.Items
+                Assert.False(String.IsNullOrEmpty(item), box.Name)
+            Next
+        Next
+        Assert.Equal(17, f.ComboBox优先信道.Items.Count)
+        Assert.Equal(10, f.ComboBox静噪等级.Items.Count)
+    End Sub
+
+    <Fact>
+    Sub About_shows_the_version()
+        Dim f As Form1 = MainForm()
+        Dim shown As String = Nothing
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim box = Global.JALRADOR.My.MyProject.Forms.AboutBox关于
+                               If box.Visible Then
+                                   t.Stop()
+                                   shown = box.LabelVersion.Text
+                                   box.Close()
+                               End If
+                           End Sub
+        t.Start()
+        f.关于TCToolStripMenuItem.PerformClick()
+        Assert.Equal("V 1.0.4", shown)
+    End Sub
+
+    <Fact>
+    Sub Save_new_open_gives_back_channels_and_options()
+        Dim f As Form1 = MainForm()
+        Dim file As String = Path.GetTempFileName()
+        f.新建NToolStripMenuItem.PerformClick()
+        f.DataGridView1.Item("Column接收频率", 2).Value = "435.12500"
+        f.DataGridView1.Item("Column发射频率", 2).Value = "436.00000"
+        f.DataGridView1.Item("Column亚音频解码", 2).Value = "88.5"
+        f.DataGridView1.Item("Column亚音频编码", 2).Value = f.CTCSSConfig("123.4")
+        f.DataGridView1.Item("Column繁忙禁发", 2).Value = f.Column繁忙禁发.Items(0)
+        f.DataGridView1.Item("Column宽窄带", 2).Value = f.Column宽窄带.Items(1)
+        f.DataGridView1.Item("Column发射功率", 2).Value = f.Column发射功率.Items(2)
+        f.DataGridView1.Item("Column扫描添加", 2).Value = f.Column扫描添加.Items(0)
+        f.DataGridView1.Item("Column扰频", 2).Value = f.Column扰频.Items(1)
+        f.DataGridView1.Item("Column压扩", 2).Value = f.Column压扩.Items(0)
+        f.DataGridView1.Item("ColumnDTMF", 2).Value = f.ColumnDTMF.Items(1)
+        f.DataGridView1.Item("Column静噪模式", 2).Value = f.Column静噪模式.Items(2)
+        f.ComboBox静噪等级.SelectedIndex = 7
+        f.CheckBox按键音.Checked = False
+        f.NumericUpDownHP_MF.Value = 77
+        f.TextBox发射开始码.Text = "123#"
+        f.DataGridView2.Item("Column别名", 4).Value = "AB"
+        f.WriteLine_Text(file)
+        Dim saved As Object() = Row(f, 2)
+
+        f.新建NToolStripMenuItem.PerformClick()
+        f.NumericUpDownHP_MF.Value = 0
+        Assert.Equal("", f.DataGridView1.Item("Column接收频率", 2).Value)
+        f.ReadLine_Text(file)
+
+        Assert.Equal(saved, Row(f, 2))
+        Assert.Equal("", f.DataGridView1.Item("Column接收频率", 3).Value)
+        Assert.Equal(7, f.ComboBox静噪等级.SelectedIndex)
+        Assert.False(f.CheckBox按键音.Checked)
+        Assert.Equal(77D, f.NumericUpDownHP_MF.Value)
+        Assert.Equal("123#", f.TextBox发射开始码.Text)
+        Assert.Equal("AB", f.DataGridView2.Item("Column别名", 4).Value)
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Sub Language_is_kept_across_a_restart_and_keeps_the_table()
+        Dim setting As String = Application.StartupPath & "语言"
+        IO.File.Delete(setting)
+        Dim f As Form1 = Restart()
+        Assert.Equal("en", publicva.Language)
+        Assert.True(IO.File.Exists(setting))
+
+        f.新建NToolStripMenuItem.PerformClick()
+        f.DataGridView1.Item("Column接收频率", 0).Value = "440.00000"
+        f.DataGridView1.Item("Column发射频率", 0).Value = "440.00000"
+        f.DataGridView1.Item("Column亚音频解码", 0).Value = f.Column亚音频解码.Items(0)
+        f.DataGridView1.Item("Column亚音频编码", 0).Value = "D023N"
+        f.DataGridView1.Item("Column宽窄带", 0).Value = "Narrow"
+        f.ToolStripLabel繁.PerformClick()
+        Assert.Equal("zh-CHT", publicva.Language)
+        Assert.Equal("440.00000", f.DataGridView1.Item("Column接收频率", 0).Value)
+        Assert.Equal("關", f.DataGridView1.Item("Column亚音频解码", 0).Value)
+        Assert.Equal("D023N", f.DataGridView1.Item("Column亚音频编码", 0).Value)
+        Assert.Equal("窄帶", f.DataGridView1.Item("Column宽窄带", 0).Value)
+
+        Restart()
+        Assert.Equal("zh-CHT", publicva.Language)
+        MainForm().ToolStripLabel2.PerformClick()
+        Assert.Equal("en", publicva.Language)
+    End Sub
+
+    Private Shared Function Row(f As Form1, r As Integer) As Object()
+        Dim values As New List(Of Object)
+        For Each c As DataGridViewColumn In f.DataGridView1.Columns
+            values.Add(f.DataGridView1.Item(c.Index, r).Value)
+        Next
+        Return values.ToArray()
+    End Function
+End Class

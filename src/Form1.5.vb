@@ -666,7 +666,6 @@ Partial Public Class Form1
         publicva.RSR232Page = 0
         publicva.RSR232Add = 0
         publicva.Rsr232Received_JS = 1 '接收累加值
-        SerialPort1.DiscardNull = False
         If SerialPort1.IsOpen Then
             Try
                 SerialPort1.Close()

@@ -112,7 +112,9 @@ Public Class MainWindowTests
         f.DataGridView1.Item("Column发射频率", 0).Value = "440.00000"
         f.DataGridView1.Item("Column亚音频解码", 0).Value = f.Column亚音频解码.Items(0)
         f.DataGridView1.Item("Column亚音频编码", 0).Value = "D023N"
-        f.DataGridView1.Item("Column宽窄带", 0).Value = "Narrow"
+        For Each c As DataGridViewComboBoxColumn In {f.Column繁忙禁发, f.Column宽窄带, f.Column发射功率, f.Column扫描添加, f.Column扰频, f.Column压扩, f.ColumnDTMF, f.Column静噪模式}
+            f.DataGridView1.Item(c.Name, 0).Value = c.Items(1)
+        Next
         f.ToolStripLabel繁.PerformClick()
         Assert.Equal("zh-CHT", publicva.Language)
         Assert.Equal("440.00000", f.DataGridView1.Item("Column接收频率", 0).Value)

@@ -670,5 +670,7 @@ Partial Public Class Form1
         My.Forms.AboutBox关于.LogoPictureBox.Image = My.Resources._323
         ' The version text is a fixed literal and is the same in every language.
         My.Forms.AboutBox关于.LabelVersion.Text = "V 1.0.4"
+        ' Mono redraws the column headers only when the grid is invalidated.
+        DataGridView1.Invalidate()
     End Sub
 End Class

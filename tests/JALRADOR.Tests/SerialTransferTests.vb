@@ -1,12 +1,15 @@
 ''' <summary>
-''' Starts the stand-in radio (stubs/RadioStub) behind /dev/ttyUSB0 through socat, and stops it
-''' after the class. The runner itself must run with LD_PRELOAD=stubs/ptyshim.so, and the shim
-''' and the stand-in must be built (tests/run.sh does both).
+''' Starts the stand-in radio (stubs/RadioStub) behind a pty pair of its own (Port, so neither
+''' /dev/ttyUSB0 nor another run is touched) through socat, and stops it after the class. The
+''' runner itself must run with LD_PRELOAD=stubs/ptyshim.so, and the shim and the stand-in must be
+''' built (tests/run.sh does both).
 ''' </summary>
 Public Class RadioFixture
     Implements IDisposable
-    Public ReadOnly MemFile As String = Path.Combine(Path.GetTempPath(), "jalrador-test-radio.bin")
-    Private ReadOnly Links() As String = {"/dev/ttyUSB0", "/tmp/jalrador-test-radio"}
+    Shared ReadOnly Name As String = Path.Combine(Path.GetTempPath(), "jalrador-radio-" & System.Diagnostics.Process.GetCurrentProcess().Id)
+    Public ReadOnly MemFile As String = Name & ".bin"
+    Public ReadOnly Port As String = Name & "-pc"
+    Private ReadOnly RadioEnd As String = Name & "-radio"
     Private ReadOnly Procs As New List(Of System.Diagnostics.Process)
 
     Public Sub New()
@@ -17,13 +20,13 @@ Public Class RadioFixture
         stubs = Path.Combine(stubs, "stubs")
         Dim exe As String = Path.Combine(stubs, "RadioStub/bin/Release/net48/RadioStub.exe")
         If Not File.Exists(exe) Then exe = exe.Replace("Release", "Debug")
-        Start("socat", "pty,link=" & Links(0) & ",raw,echo=0 pty,link=" & Links(1) & ",raw,echo=0")
+        Start("socat", "pty,link=" & Port & ",raw,echo=0 pty,link=" & RadioEnd & ",raw,echo=0")
         For i As Integer = 1 To 50
-            If File.Exists(Links(1)) Then Exit For
+            If File.Exists(RadioEnd) Then Exit For
             System.Threading.Thread.Sleep(100)
         Next
         ' The stand-in says "ready" once its port is open.
-        Dim p As System.Diagnostics.Process = Start("mono", exe & " " & Links(1) & " " & MemFile)
+        Dim p As System.Diagnostics.Process = Start("mono", exe & " " & RadioEnd & " " & MemFile)
         Assert.Equal("ready", p.StandardOutput.ReadLine())
     End Sub
 
@@ -39,7 +42,7 @@ Public Class RadioFixture
             p.Kill()
             p.WaitForExit(5000)
         Next
-        For Each l As String In Links
+        For Each l As String In {Port, RadioEnd, MemFile}
             File.Delete(l)
         Next
     End Sub
@@ -58,7 +61,7 @@ Public Class SerialTransferTests
         Me.Radio = radio
         F = MainForm()
         F.RSR232_Exit()
-        F.SerialPort1.PortName = "/dev/ttyUSB0"
+        F.SerialPort1.PortName = radio.Port
         F.TextBox写频密码.Text = ""
     End Sub
 

@@ -281,7 +281,11 @@ Public Class SerialTransferTests
         WaitFor(Function() publicva.RSR232Stact = 4 And Not publicva.F_PowMsg)
         Assert.Equal(&H80, F.NumericUpDownLP_MF.Value)
         F.NumericUpDownLP_MF.Value = 100
-        WaitFor(Function() Mem().Length > 1012 AndAlso Mem()(1012) = 100)
+        ' The stand-in rewrites its file on every change; a read in between may find it short.
+        WaitFor(Function()
+                    Dim m() As Byte = Mem()
+                    Return m.Length > 1012 AndAlso m(1012) = 100
+                End Function)
         Handler("Button退出调试_Click")
         WaitFor(Function() Not F.Timer1.Enabled)
         Dim want() As Byte = Part(Blank(), 1008, 1016)

@@ -57,6 +57,7 @@ Public Class 读频提示框
     ''' otherwise, must match the count the transfer reports.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Form1.Channel_Data_Write()
         If (UARTCom = &H80) Then
             If F_Debugging = True Then
                 Form1.RSR232_Start(82, 3, 112) '发送读频命令

@@ -128,6 +128,76 @@ Public Class MainWindowTests
         Assert.Equal("en", publicva.Language)
     End Sub
 
+    ' Types text into a cell and ends the edit, as the user's typing and Enter do.
+    Private Shared Sub Type(f As Form1, column As String, r As Integer, text As String)
+        f.DataGridView1.CurrentCell = f.DataGridView1.Item(column, r)
+        f.DataGridView1.BeginEdit(True)
+        f.DataGridView1.EditingControl.Text = text
+        f.DataGridView1.EndEdit()
+    End Sub
+
+    <Fact>
+    Sub Channel_editing_snaps_fills_checks_the_range_and_follows_the_tone()
+        Dim f As Form1 = MainForm()
+        f.新建NToolStripMenuItem.PerformClick()
+        Assert.Equal(0, Answering(DialogResult.OK, Sub()
+                                                       Type(f, "Column接收频率", 0, "430.0123")
+                                                       Type(f, "Column接收频率", 1, "446.00625")
+                                                       Type(f, "Column亚音频解码", 0, "88.5")
+                                                   End Sub))
+        Assert.Equal("430.01250", f.DataGridView1.Item("Column接收频率", 0).Value)
+        Assert.Equal("430.01250", f.DataGridView1.Item("Column发射频率", 0).Value)
+        Assert.Equal(f.Column发射功率.Items(2), f.DataGridView1.Item("Column发射功率", 0).Value)
+        Assert.Equal(f.Column信道.Items(0), f.DataGridView1.Item("Column信道", 0).Value)
+        Assert.Equal(f.Column信道.Items(1), f.DataGridView1.Item("Column信道", 1).Value)
+        Assert.Equal(f.Column静噪模式.Items(2), f.DataGridView1.Item("Column静噪模式", 0).Value)
+        Assert.Equal("88.5", f.DataGridView1.Item("Column亚音频编码", 0).Value)
+
+        ' Outside the model range (400-475MHz): the message, and the whole row is emptied.
+        Assert.Equal(1, Answering(DialogResult.OK, Sub() Type(f, "Column接收频率", 1, "500")))
+        Assert.Equal("", f.DataGridView1.Item("Column接收频率", 1).Value)
+        Assert.Equal("", f.DataGridView1.Item("Column发射频率", 1).Value)
+        Assert.Equal("", f.DataGridView1.Item("Column发射功率", 1).Value)
+    End Sub
+
+    <Fact>
+    Sub A_new_model_range_asks_then_clears_every_channel_or_keeps_the_old_range()
+        Dim f As Form1 = MainForm()
+        f.新建NToolStripMenuItem.PerformClick()
+        publicva.F_FreqRangChangMsg = False
+        f.DataGridView1.Item("Column接收频率", 3).Value = "470.00000"
+        f.DataGridView1.Item("Column接收频率", 5).Value = "435.00000"
+        Dim range As String = f.ToolStripStatusLabel频率范围.Text
+
+        Assert.Equal(1, Answering(DialogResult.No, Sub() f.ComboBox机型.SelectedIndex = 2))
+        Assert.Equal(range, f.ToolStripStatusLabel频率范围.Text)
+        Assert.Equal("470.00000", f.DataGridView1.Item("Column接收频率", 3).Value)
+
+        Assert.Equal(1, Answering(DialogResult.Yes, Sub() f.ComboBox机型.SelectedIndex = 3))
+        Assert.Equal("450-520MHz", f.ToolStripStatusLabel频率范围.Text)
+        For i As Integer = 0 To 15
+            Assert.Equal("", f.DataGridView1.Item("Column接收频率", i).Value)
+        Next
+        Answering(DialogResult.Yes, Sub() f.ComboBox机型.SelectedIndex = 0)
+    End Sub
+
+    <Fact>
+    Sub Engineering_unlock_shows_the_groups_only_for_the_right_entry()
+        Dim f As Form1 = MainForm()
+        f.TabControl嵌入信息.SelectedTab = f.TabPage4
+        ' GroupBox5's page is taken out of the window at load, so the box is read on its own.
+        f.GroupBox5.Parent = Nothing
+        For Each entry As String In {"771081", "771080", "771081", ""}
+            f.TextBox密码.Text = entry
+            Assert.Equal(1, Answering(DialogResult.OK, Sub() f.Button1.PerformClick()))
+            Assert.Equal(entry = "771081", f.GroupBox7.Visible)
+            Assert.Equal(entry = "771081", f.GroupBox5.Visible)
+            Assert.Equal("", f.TextBox密码.Text)
+        Next
+        f.GroupBox5.Parent = f.TabPage5
+        f.TabControl嵌入信息.SelectedIndex = 0
+    End Sub
+
     Private Shared Function Row(f As Form1, r As Integer) As Object()
         Dim values As New List(Of Object)
         For Each c As DataGridViewColumn In f.DataGridView1.Columns

@@ -246,21 +246,29 @@ Public Class SerialTransferTests
     End Sub
 
     <Fact>
-    Public Sub ParameterReadAndWrite_Cover880To935()
+    Public Sub ParameterReadAndWrite_Cover880To935_AndTheReadKeepsTheScreen()
         Dim m() As Byte = Blank()
         For i As Integer = 880 To 935
             m(i) = i - 879
         Next
         Seed(m)
-        publicva.Channel_Data_Byte(879) = &H11
-        publicva.Channel_Data_Byte(936) = &H22
+        ' As at the start: nothing read yet. The screen holds a channel and a model range.
+        Array.Clear(publicva.Channel_Data_Byte, 0, publicva.Channel_Data_Byte.Length)
+        publicva.F_FreqRangChangMsg = True
+        F.ComboBox机型.SelectedIndex = 2
+        F.DataGridView1("Column接收频率", 0).Value = "435.12500"
+        F.DataGridView1("Column发射频率", 0).Value = "435.12500"
+        F.NumericUpDown_SQL1_49H_OPEN.Value = 50
+        F.TextBox待机低压.Text = "99"
         Using u As New User
             Handler("Button参数读频_Click")
             Assert.False(u.TimedOut)
         End Using
         Assert.Equal(Part(m, 880, 935), Part(publicva.Channel_Data_Byte, 880, 935))
-        Assert.Equal(&H11, publicva.Channel_Data_Byte(879))
-        Assert.Equal(&H22, publicva.Channel_Data_Byte(936))
+        Assert.Equal(1D, F.NumericUpDown_SQL1_49H_OPEN.Value)
+        Assert.Equal("25", F.TextBox待机低压.Text)
+        Assert.Equal("435.12500", F.DataGridView1("Column接收频率", 0).Value)
+        Assert.Equal(2, F.ComboBox机型.SelectedIndex)
 
         Seed(Blank())
         Using u As New User
@@ -281,10 +289,15 @@ Public Class SerialTransferTests
         WaitFor(Function() publicva.RSR232Stact = 4 And Not publicva.F_PowMsg)
         Assert.Equal(&H80, F.NumericUpDownLP_MF.Value)
         F.NumericUpDownLP_MF.Value = 100
-        ' The stand-in rewrites its file on every change; a read in between may find it short.
+        ' The stand-in rewrites its file on every change; a read in between may find it short or
+        ' fail, which counts as not yet.
         WaitFor(Function()
-                    Dim m() As Byte = Mem()
-                    Return m.Length > 1012 AndAlso m(1012) = 100
+                    Try
+                        Dim m() As Byte = Mem()
+                        Return m.Length > 1012 AndAlso m(1012) = 100
+                    Catch ex As IOException
+                        Return False
+                    End Try
                 End Function)
         Handler("Button退出调试_Click")
         WaitFor(Function() Not F.Timer1.Enabled)

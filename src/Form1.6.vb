@@ -82,6 +82,8 @@ Partial Public Class Form1
                     ' If the text is not among the items, IndexOf returns -1 and the selection is
                     ' cleared.
                     ComboBox机型.SelectedIndex = ComboBox机型.Items.IndexOf(polename(0))
+                    ' Cleared also when the range was already on screen and so raised no change.
+                    F_FreqRangChangMsg = False
 
                     ' Channel records are 16 bytes each, starting at offset 16. Channel J uses
                     ' bytes J*16+16 to J*16+31, so channel 15 uses 256..271. Within a record:

@@ -269,6 +269,10 @@ Public Class SerialTransferTests
         Assert.Equal("25", F.TextBox待机低压.Text)
         Assert.Equal("435.12500", F.DataGridView1("Column接收频率", 0).Value)
         Assert.Equal(2, F.ComboBox机型.SelectedIndex)
+        ' The read left the range as it was, so the next change still asks, and No keeps the channel.
+        Assert.Equal(1, Answering(DialogResult.No, Sub() F.ComboBox机型.SelectedIndex = 3))
+        Assert.Equal("435.12500", F.DataGridView1("Column接收频率", 0).Value)
+        F.ComboBox机型.SelectedIndex = 2
 
         Seed(Blank())
         Using u As New User

@@ -272,7 +272,7 @@ Public Class SerialTransferTests
         ' The read left the range as it was, so the next change still asks, and No keeps the channel.
         Assert.Equal(1, Answering(DialogResult.No, Sub() F.ComboBox机型.SelectedIndex = 3))
         Assert.Equal("435.12500", F.DataGridView1("Column接收频率", 0).Value)
-        F.ComboBox机型.SelectedIndex = 2
+        Answering(DialogResult.Yes, Sub() F.ComboBox机型.SelectedIndex = 0)
 
         Seed(Blank())
         Using u As New User

@@ -129,6 +129,9 @@ Public Class MemoryImageTests
         Decode(f)
 
         Assert.Equal(expected, Snapshot(f))
+        ' The first range again, so that a later New has no range change to ask about.
+        publicva.F_FreqRangChangMsg = True
+        f.ComboBox机型.SelectedIndex = 0
     End Sub
 
     <Fact>

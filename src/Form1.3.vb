@@ -360,7 +360,7 @@ Partial Public Class Form1
         Dim i As Integer
         i = Me.DataGridView1.CurrentCell.RowIndex
         '如果接收频率为空,则值可以写入联系人名称
-        If "" = Me.DataGridView1.Item("Column接收频率", i).Value.ToString Then
+        If "" = Convert.ToString(Me.DataGridView1.Item("Column接收频率", i).Value) Then
             Me.DataGridView1.CurrentCell = Me.DataGridView1.Rows(i).Cells(0)
             Me.DataGridView1.BeginEdit(True)
         End If
@@ -373,6 +373,8 @@ Partial Public Class Form1
             TB = e.Control
             '因为只有当前单元格为combox或者textbox.所以就只能取出此控件来
             TB = e.Control
+            ' The grid reuses one editing control, so the handler is taken off before it is added.
+            RemoveHandler TB.KeyPress, AddressOf Cells_KeyPress
             AddHandler TB.KeyPress, AddressOf Cells_KeyPress
             '为手动输入的时候添加限制
         Else
@@ -386,6 +388,7 @@ Partial Public Class Form1
                 Dim CB As New DataGridViewComboBoxEditingControl
                 CB = e.Control
                 CB = e.Control
+                RemoveHandler CB.KeyPress, AddressOf Cells_KeyPress
                 AddHandler CB.KeyPress, AddressOf Cells_KeyPress
             End If
 
@@ -436,6 +439,8 @@ Partial Public Class Form1
                         e.Handled = False
                     End If
                 End If
+            ElseIf Me.DataGridView1.CurrentCell.ColumnIndex < 2 And Not Char.IsControl(e.KeyChar) Then
+                e.Handled = True
             End If
 
             If Me.DataGridView1.CurrentCell.ColumnIndex = 2 Or Me.DataGridView1.CurrentCell.ColumnIndex = 3 Then
@@ -457,6 +462,7 @@ Partial Public Class Form1
             TB = e.Control
             '因为只有当前单元格为combox或者textbox.所以就只能取出此控件来
             TB = e.Control
+            RemoveHandler TB.KeyPress, AddressOf Cells11_KeyPress
             AddHandler TB.KeyPress, AddressOf Cells11_KeyPress
         End If
     End Sub
@@ -519,15 +525,14 @@ Partial Public Class Form1
     End Sub
 
     Private Sub COMToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles COMToolStripMenuItem.Click
-        ' The earlier index is restored by position when the old text is still found in the new
-        ' list.
-        Dim comItemPos As Integer = COMToolStripMenuItem.ComboBox.SelectedIndex
+        ' The earlier port is selected again when its name is still found in the new list.
+        Dim comItemText As String = COMToolStripMenuItem.ComboBox.Text
         COMToolStripMenuItem.ComboBox.Items.Clear()
         GetSerialPortNames()
-        If -1 = COMToolStripMenuItem.ComboBox.FindString(COMToolStripMenuItem.ComboBox.Text) Then
+        If -1 = COMToolStripMenuItem.ComboBox.FindStringExact(comItemText) Then
             COMToolStripMenuItem.ComboBox.SelectedIndex = 0
         Else
-            COMToolStripMenuItem.ComboBox.SelectedIndex = comItemPos
+            COMToolStripMenuItem.ComboBox.SelectedIndex = COMToolStripMenuItem.ComboBox.FindStringExact(comItemText)
         End If
         publicva.COM_SelectIndex = COMToolStripMenuItem.ComboBox.SelectedIndex
     End Sub

@@ -59,11 +59,13 @@ Partial Public Class Form1
         ' This draws the 1-based row number (row index 0 shows "1") over the row header, offset 10
         ' pixels right and 5 pixels down from the row's top-left corner.
         e.Graphics.DrawString((e.RowIndex + 1).ToString, DataGridView1.DefaultCellStyle.Font, dis, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        dis.Dispose()
     End Sub
 
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
         Dim dis As Drawing.Brush = New SolidBrush(DataGridView2.RowHeadersDefaultCellStyle.ForeColor)
         e.Graphics.DrawString((e.RowIndex + 1).ToString, DataGridView2.DefaultCellStyle.Font, dis, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        dis.Dispose()
     End Sub
 
     Private Sub 读频RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读频RToolStripMenuItem.Click

@@ -125,8 +125,8 @@ Partial Public Class Form1
                         End If
                     Next
 
-                    ' An exception in any assignment ends this block. Every field after it keeps
-                    ' its previous value, and the loaded channel table is still shown.
+                    ' An exception in any assignment ends this block and is shown. Every field
+                    ' after it keeps its previous value, and the loaded channel table is still shown.
                     Try
 
                         '********************************************************************************************************'
@@ -226,7 +226,7 @@ Partial Public Class Form1
                         TextBox发射结束码.Text = Get_DTMF(Temp_16BytePos, 15)
 
                     Catch ex As Exception
-
+                        MsgBox(ex.Message, MsgBoxStyle.Exclamation, publicva.Type)
                     End Try
                 Case "Write"
                     写频提示框.ProgressBar写频.Value = JianDouValue
@@ -255,7 +255,7 @@ Partial Public Class Form1
                     Case "zh-CHT"
                         MsgBox("傳輸中斷請檢測線路連接後重試!!!", MsgBoxStyle.Exclamation, publicva.Type)
                 End Select
-                RSR232_SendCom(&H62)                                        'b后是a
+                If SerialPort1.IsOpen Then RSR232_SendCom(&H62) 'b后是a
                 RSR232_OverTime_Exit()
                 Exit Sub
             End If
@@ -283,7 +283,14 @@ Partial Public Class Form1
 
                     '定时器 和  通信状态.
                     RSR232Time = RSR232_DELAY
-                    SerialPort1.Open()
+                    ' A port that cannot be opened is passed over: the next tick expires and the
+                    ' search goes on with the next port.
+                    Try
+                        SerialPort1.Open()
+                    Catch ex As Exception
+                        RSR232Time = 1
+                        Exit Sub
+                    End Try
                     F_UART_RX_Stact0 = False
                     RSR232Stact = 0
                     rsr232_Send_Fist()

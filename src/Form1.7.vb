@@ -485,7 +485,7 @@ Partial Public Class Form1
                                                         "D654I", "D662I", "D664I", "D703I", "D712I",
                                                         "D723I", "D731I", "D732I", "D734I", "D743I", "D754I"})
             Case "zh-CHT"
-                Column信令.Items.AddRange(New Object() {"关",
+                Column信令.Items.AddRange(New Object() {"關",
                                                         "01", "02", "03", "04", "05", "06", "07",
                                                         "08", "09", "10", "11", "12", "13", "14",
                                                         "15", "16", "17", "18", "19", "20", "21",

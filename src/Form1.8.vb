@@ -200,9 +200,9 @@ Partial Public Class Form1
             ' A new value goes into both column lists so either column can select it later, and
             ' the cell itself is set to the formatted text.
             If Column亚音频解码.Items.Contains(e.FormattedValue) = False Then
-                Column亚音频解码.Items.Add(DataStrValue)
+                If Column亚音频解码.Items.Contains(DataStrValue) = False Then Column亚音频解码.Items.Add(DataStrValue)
                 DataGridView1("Column亚音频解码", TEMP_Row).Value = DataStrValue
-                If Column亚音频编码.Items.Contains(e.FormattedValue) = False Then
+                If Column亚音频编码.Items.Contains(DataStrValue) = False Then
                     Column亚音频编码.Items.Add(DataStrValue)
                 End If
 
@@ -210,9 +210,9 @@ Partial Public Class Form1
         End If
         If DataGridView1.CurrentCell.ColumnIndex = 3 Then
             If (Column亚音频编码.Items.Contains(e.FormattedValue) = False) Then
-                Column亚音频编码.Items.Add(DataStrValue)
+                If Column亚音频编码.Items.Contains(DataStrValue) = False Then Column亚音频编码.Items.Add(DataStrValue)
                 DataGridView1("Column亚音频编码", TEMP_Row).Value = DataStrValue
-                If Column亚音频解码.Items.Contains(e.FormattedValue) = False Then
+                If Column亚音频解码.Items.Contains(DataStrValue) = False Then
                     Column亚音频解码.Items.Add(DataStrValue)
                 End If
 

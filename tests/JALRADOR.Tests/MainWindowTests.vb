@@ -198,6 +198,21 @@ Public Class MainWindowTests
         f.TabControl嵌入信息.SelectedIndex = 0
     End Sub
 
+    <Fact>
+    Sub Refreshing_the_port_list_keeps_the_chosen_port()
+        Dim f As Form1 = MainForm()
+        Dim ports As ComboBox = f.COMToolStripMenuItem.ComboBox
+        f.COMToolStripMenuItem.PerformClick()
+        ' A port that has gone since the last refresh stood before the chosen one.
+        ports.Items.Insert(0, "/dev/jalrador-gone")
+        ports.SelectedIndex = ports.Items.Count - 1
+        Dim chosen As String = ports.Text
+        f.COMToolStripMenuItem.PerformClick()
+        Assert.Equal(chosen, ports.Text)
+        Assert.Equal(ports.SelectedIndex, publicva.COM_SelectIndex)
+        ports.SelectedIndex = 0
+    End Sub
+
     Private Shared Function Row(f As Form1, r As Integer) As Object()
         Dim values As New List(Of Object)
         For Each c As DataGridViewColumn In f.DataGridView1.Columns

@@ -160,6 +160,17 @@ Public Class SerialTransferTests
         Return p
     End Function
 
+    ''' <summary>
+    ''' Runs a read as the menu does, with Start pressed; returns how many message boxes it showed.
+    ''' </summary>
+    Private Function Read() As Integer
+        Using u As New User
+            Handler("读频RToolStripMenuItem_Click")
+            Assert.False(u.TimedOut)
+            Return u.Boxes
+        End Using
+    End Function
+
     <Fact>
     Public Sub Read_FillsTableAndOptionsFromTheRadio()
         Dim m() As Byte = Blank()
@@ -170,10 +181,7 @@ Public Class SerialTransferTests
         m(928) = 1 : m(929) = 2 : m(930) = 3
         Seed(m)
         F.TextBox发射开始码.Text = "9"
-        Using u As New User
-            Handler("读频RToolStripMenuItem_Click")
-            Assert.False(u.TimedOut)
-        End Using
+        Assert.Equal(0, Read())
         Assert.Equal(1016, publicva.JianDouValue)
         Assert.Equal(Part(m, 0, 1015), Part(publicva.Channel_Data_Byte, 0, 1015))
         Assert.Equal("446.00625", F.DataGridView1("Column接收频率", 0).Value)
@@ -182,6 +190,29 @@ Public Class SerialTransferTests
         Assert.Equal(2, F.ComboBox静噪等级.SelectedIndex)
         Assert.Equal("123", F.TextBox发射开始码.Text)
         Assert.Equal(0, F.ComboBox机型.SelectedIndex)
+
+        ' A silent first port, then one that is gone, then the radio, whose squelch level byte is
+        ' out of range: the search reaches the radio, and the bad byte is reported.
+        m(961) = &HFF
+        Seed(m)
+        Dim ports As ComboBox = F.COMToolStripMenuItem.ComboBox
+        ports.Items.Clear()
+        ports.Items.AddRange({"/dev/ptmx", Radio.Port & "-gone", Radio.Port})
+        ports.SelectedIndex = 0
+        publicva.COM_SelectIndex = 0
+        F.SerialPort1.PortName = "/dev/ptmx"
+        Assert.Equal(1, Read())
+        Assert.Equal(1016, publicva.JianDouValue)
+        Assert.Equal(Radio.Port, F.SerialPort1.PortName)
+        ' When the last port tried is gone, the search still ends with its message.
+        ports.Items.Clear()
+        ports.Items.Add(Radio.Port & "-gone")
+        F.SerialPort1.PortName = "/dev/ptmx"
+        Assert.Equal(1, Read())
+        Assert.False(F.Timer1.Enabled)
+        ports.Items.Clear()
+        F.GetSerialPortNames()
+        ports.SelectedIndex = 0
     End Sub
 
     <Fact>

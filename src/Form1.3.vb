@@ -529,10 +529,11 @@ Partial Public Class Form1
         Dim comItemText As String = COMToolStripMenuItem.ComboBox.Text
         COMToolStripMenuItem.ComboBox.Items.Clear()
         GetSerialPortNames()
-        If -1 = COMToolStripMenuItem.ComboBox.FindStringExact(comItemText) Then
+        Dim comItemPos As Integer = COMToolStripMenuItem.ComboBox.FindStringExact(comItemText)
+        If -1 = comItemPos Then
             COMToolStripMenuItem.ComboBox.SelectedIndex = 0
         Else
-            COMToolStripMenuItem.ComboBox.SelectedIndex = COMToolStripMenuItem.ComboBox.FindStringExact(comItemText)
+            COMToolStripMenuItem.ComboBox.SelectedIndex = comItemPos
         End If
         publicva.COM_SelectIndex = COMToolStripMenuItem.ComboBox.SelectedIndex
     End Sub

@@ -210,9 +210,7 @@ Public Class SerialTransferTests
         F.SerialPort1.PortName = "/dev/ptmx"
         Assert.Equal(1, Read())
         Assert.False(F.Timer1.Enabled)
-        ports.Items.Clear()
-        F.GetSerialPortNames()
-        ports.SelectedIndex = 0
+        F.COMToolStripMenuItem.PerformClick()
     End Sub
 
     <Fact>

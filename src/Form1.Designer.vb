@@ -913,9 +913,9 @@ Partial Class Form1
         '
         resources.ApplyResources(Me.Label紧急呼叫开关, "Label紧急呼叫开关")
         Me.Label紧急呼叫开关.Name = "Label紧急呼叫开关"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeSettingsTab()
+        InitializeChannelTab()
+        InitializeAdjustTab()
+        InitializeTuningTabs()
     End Sub
 End Class

@@ -5,7 +5,7 @@ Partial Class Form1
     '可以使用 Windows 窗体设计器修改它。  
     '不要使用代码编辑器修改它。
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeTuningTabs()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.NumericUpDownpkdet_th_l_n.Name = "NumericUpDownpkdet_th_l_n"
         Me.NumericUpDownpkdet_th_l_n.Value = New Decimal(New Integer() {7, 0, 0, 0})

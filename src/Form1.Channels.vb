@@ -368,11 +368,9 @@ Partial Public Class Form1
 
     Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
         If Me.DataGridView1.CurrentCell.ColumnIndex < 2 Then
-            Dim TB As New DataGridViewTextBoxEditingControl
             '这里是取出了这个为当前单元格为控件的第一个控件,而不是这个控件.完全是为了取出控件的属性而已
-            TB = e.Control
             '因为只有当前单元格为combox或者textbox.所以就只能取出此控件来
-            TB = e.Control
+            Dim TB As DataGridViewTextBoxEditingControl = e.Control
             ' The grid reuses one editing control, so the handler is taken off before it is added.
             RemoveHandler TB.KeyPress, AddressOf Cells_KeyPress
             AddHandler TB.KeyPress, AddressOf Cells_KeyPress
@@ -384,12 +382,8 @@ Partial Public Class Form1
                 Dim c As ComboBox = CType(e.Control, ComboBox)
                 c.DropDownStyle = ComboBoxStyle.DropDown
                 c.MaxLength = 5
-
-                Dim CB As New DataGridViewComboBoxEditingControl
-                CB = e.Control
-                CB = e.Control
-                RemoveHandler CB.KeyPress, AddressOf Cells_KeyPress
-                AddHandler CB.KeyPress, AddressOf Cells_KeyPress
+                RemoveHandler c.KeyPress, AddressOf Cells_KeyPress
+                AddHandler c.KeyPress, AddressOf Cells_KeyPress
             End If
 
         End If
@@ -458,10 +452,8 @@ Partial Public Class Form1
 
     Private Sub DataGridView2_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView2.EditingControlShowing
         If Me.DataGridView2.CurrentCell.ColumnIndex = 1 Then '针对别名列
-            Dim TB As New DataGridViewTextBoxEditingControl
-            TB = e.Control
             '因为只有当前单元格为combox或者textbox.所以就只能取出此控件来
-            TB = e.Control
+            Dim TB As DataGridViewTextBoxEditingControl = e.Control
             RemoveHandler TB.KeyPress, AddressOf Cells11_KeyPress
             AddHandler TB.KeyPress, AddressOf Cells11_KeyPress
         End If
@@ -500,9 +492,7 @@ Partial Public Class Form1
     Private Sub DataGridView2_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellEndEdit
         Dim Str1 As String
         Dim i As Integer
-        Dim j As Integer
         i = Me.DataGridView2.CurrentCell.RowIndex
-        j = Me.DataGridView2.CurrentCell.ColumnIndex
         Str1 = Me.DataGridView2.Item("Column别名", i).Value
         ' Emptying the alias also empties that row's code.
         If "" = Str1 Then
@@ -542,7 +532,7 @@ Partial Public Class Form1
         ' The choice takes effect when the pointer leaves the menu item, not on selection.
         ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
         Try
-            SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString()
+            SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
         Catch ex As Exception
             SerialPort1.PortName = "COM1"
         End Try

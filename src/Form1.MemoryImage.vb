@@ -67,7 +67,7 @@ Partial Public Class Form1
 
         ' Channel records. An empty channel writes only its two FF frequencies.
         For J = 0 To CHANNELNUMBEL - 1
-            pos = J * 16 + 16
+            pos = J * 16 + C_CHAddress
             rx = DataGridView1("Column接收频率", J).Value
             tx = DataGridView1("Column发射频率", J).Value
             Put_Freq(pos, rx)

@@ -94,12 +94,11 @@ Partial Public Class Form1
     Private Sub ComboBox机型_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox机型.SelectedIndexChanged
         Dim myStr As String
         Dim txt_Value As Double
-        Dim KK As Integer = Me.ComboBox机型.SelectedIndex
         ' The model text holds the lower limit in its first three characters and the upper limit
         ' in characters 5 to 7, both in MHz. "400-470" gives MinFreq 40000000 and MaxFreq
         ' 47000000. Text shorter than seven characters throws here.
-        Dim MaxFreq_temp As Integer = CDbl(ComboBox机型.Text.ToString.Substring(4, 3)) * 100000
-        Dim MinFreq_temp As Integer = CDbl(ComboBox机型.Text.ToString.Substring(0, 3)) * 100000
+        Dim MaxFreq_temp As Integer = CDbl(ComboBox机型.Text.Substring(4, 3)) * 100000
+        Dim MinFreq_temp As Integer = CDbl(ComboBox机型.Text.Substring(0, 3)) * 100000
         '频段相同，不进行改变
         If MaxFreq_temp = MaxFreq And MinFreq_temp = MinFreq Then Exit Sub
         Dim MSG As MsgBoxResult
@@ -107,8 +106,7 @@ Partial Public Class Form1
         ' this one change skips the prompt.
         If F_FreqRangChangMsg Then
             F_FreqRangChangMsg = False
-            ' 6 is the value of a Yes answer, the same result the prompt below returns.
-            MSG = 6
+            MSG = MsgBoxResult.Yes
         Else
             Select Case Language
                 Case "en"
@@ -121,7 +119,7 @@ Partial Public Class Form1
             MSG = MsgBox(myStr, vbYesNo, Type)
         End If
         ' On No, MaxFreq, MinFreq and the status label keep the previous range.
-        If MSG = 6 Then
+        If MSG = MsgBoxResult.Yes Then
             ToolStripStatusLabel频率范围.Text = ComboBox机型.Text
             MaxFreq = MaxFreq_temp
             MinFreq = MinFreq_temp
@@ -158,7 +156,6 @@ Partial Public Class Form1
         Dim TEMP_Row As Integer = DataGridView1.CurrentCell.RowIndex
         Dim StrValue As Double
         Dim DataStrValue As String
-        Dim myStr As String
         '判断当前列是否是下拉框的项目
         If Not (DataGridView1.CurrentCell.ColumnIndex = 2 Or DataGridView1.CurrentCell.ColumnIndex = 3) Then Exit Sub
         ' Nothing here sets e.Cancel, so input that fails a check stays in the cell but is not
@@ -178,7 +175,6 @@ Partial Public Class Form1
             Else
                 Exit Sub
             End If
-            DataStrValue = DataStrValue
         Else
             Try
                 StrValue = e.FormattedValue
@@ -271,7 +267,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' 门限值1
     ''' </summary>
-    Private Sub NumericUpDown6_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_SQL9_49H_SHUT.ValueChanged
+    Private Sub NumericUpDown_SQL9_49H_SHUT_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_SQL9_49H_SHUT.ValueChanged
     End Sub
     ''' <summary>
     ''' 静噪2门限

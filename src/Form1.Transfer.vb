@@ -30,9 +30,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim Result As Double
-        Dim i As Integer, Temp_16BytePos As Integer
+        Dim Temp_16BytePos As Integer
 
-        Dim SendData(16) As Byte                                                                '长度
         '-------------------------------------------------------------------------------------------------
         Temp_16BytePos = 0                                                                      ' S129
         '-------------------------------------------------------------------------------------------------
@@ -57,7 +56,6 @@ Partial Public Class Form1
                     RSR232_OverTime_Exit()
                     Dim J As Integer
                     Dim polename(2) As String
-                    J = 0
 
                     ' The model range is packed one digit per nibble. For example, bytes 984..987
                     ' = 00 40 00 47 give "400-470MHz".
@@ -90,9 +88,9 @@ Partial Public Class Form1
                     ' receive at +0, transmit at +4, tone decode at +8, tone encode at +10, flags
                     ' at +12.
                     For J = 0 To CHANNELNUMBEL - 1
-                        DataGridView1("Column接收频率", J).Value = Channel_Freq(J * 16 + 16)
+                        DataGridView1("Column接收频率", J).Value = Channel_Freq(J * 16 + C_CHAddress)
 
-                        DataGridView1("Column发射频率", J).Value = Channel_Freq(J * 16 + 16 + 4)
+                        DataGridView1("Column发射频率", J).Value = Channel_Freq(J * 16 + C_CHAddress + 4)
                         F_None = False
                         ' A channel with both frequencies empty is cleared and its remaining
                         ' fields are not read.
@@ -104,22 +102,22 @@ Partial Public Class Form1
                         If F_None = True Then
                             Channel_Nop(J)
                         Else
-                            DataGridView1("Column亚音频解码", J).Value = CTCSSConfig(CTCSS_DCS_Freq(J * 16 + 16 + 8))
-                            DataGridView1("Column亚音频编码", J).Value = CTCSSConfig(CTCSS_DCS_Freq(J * 16 + 16 + 10))
+                            DataGridView1("Column亚音频解码", J).Value = CTCSSConfig(CTCSS_DCS_Freq(J * 16 + C_CHAddress + 8))
+                            DataGridView1("Column亚音频编码", J).Value = CTCSSConfig(CTCSS_DCS_Freq(J * 16 + C_CHAddress + 10))
 
-                            DataGridView1("Column繁忙禁发", J).Value = Me.Column繁忙禁发.Items(Channel_Data_Byte(J * 16 + 16 + 12) And Bit0)
-                            DataGridView1("Column宽窄带", J).Value = Me.Column宽窄带.Items((Channel_Data_Byte(J * 16 + 16 + 12) And Bit2) >> 2)
-                            DataGridView1("Column扫描添加", J).Value = Me.Column扫描添加.Items((Channel_Data_Byte(J * 16 + 16 + 12) And Bit4) >> 4)
-                            DataGridView1("Column扰频", J).Value = Me.Column扰频.Items((Channel_Data_Byte(J * 16 + 16 + 12) And Bit5) >> 5)
-                            DataGridView1("Column压扩", J).Value = Me.Column压扩.Items((Channel_Data_Byte(J * 16 + 16 + 12) And Bit6) >> 6)
-                            DataGridView1("ColumnDTMF", J).Value = Me.ColumnDTMF.Items((Channel_Data_Byte(J * 16 + 16 + 12) And Bit7) >> 7)
+                            DataGridView1("Column繁忙禁发", J).Value = Me.Column繁忙禁发.Items(Channel_Data_Byte(J * 16 + C_CHAddress + 12) And Bit0)
+                            DataGridView1("Column宽窄带", J).Value = Me.Column宽窄带.Items((Channel_Data_Byte(J * 16 + C_CHAddress + 12) And Bit2) >> 2)
+                            DataGridView1("Column扫描添加", J).Value = Me.Column扫描添加.Items((Channel_Data_Byte(J * 16 + C_CHAddress + 12) And Bit4) >> 4)
+                            DataGridView1("Column扰频", J).Value = Me.Column扰频.Items((Channel_Data_Byte(J * 16 + C_CHAddress + 12) And Bit5) >> 5)
+                            DataGridView1("Column压扩", J).Value = Me.Column压扩.Items((Channel_Data_Byte(J * 16 + C_CHAddress + 12) And Bit6) >> 6)
+                            DataGridView1("ColumnDTMF", J).Value = Me.ColumnDTMF.Items((Channel_Data_Byte(J * 16 + C_CHAddress + 12) And Bit7) >> 7)
 
                             ' Bit1 forces power item 2 whatever Bit3 holds. Only when Bit1 is
                             ' clear does Bit3 choose item 0 or 1.
-                            If (Channel_Data_Byte(J * 16 + 16 + 12) And Bit1) Then
+                            If (Channel_Data_Byte(J * 16 + C_CHAddress + 12) And Bit1) Then
                                 DataGridView1("Column发射功率", J).Value = Me.Column发射功率.Items(2)
                             Else
-                                DataGridView1("Column发射功率", J).Value = Me.Column发射功率.Items((Channel_Data_Byte(J * 16 + 16 + 12) And Bit3) >> 3)
+                                DataGridView1("Column发射功率", J).Value = Me.Column发射功率.Items((Channel_Data_Byte(J * 16 + C_CHAddress + 12) And Bit3) >> 3)
                             End If
                             DataGridView1("Column静噪模式", J).Value = Me.Column静噪模式.Items(0)
                         End If
@@ -279,7 +277,7 @@ Partial Public Class Form1
                     End If
                     COMToolStripMenuItem.ComboBox.SelectedIndex = COM_SelectIndex
                     ToolStripStatusLabel端口.Text = COMToolStripMenuItem.ComboBox.Text
-                    SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text.ToString
+                    SerialPort1.PortName = COMToolStripMenuItem.ComboBox.Text
 
                     '定时器 和  通信状态.
                     RSR232Time = RSR232_DELAY

@@ -454,12 +454,12 @@ Partial Public Class Form1
         If Me.DataGridView2.CurrentCell.ColumnIndex = 1 Then '针对别名列
             '因为只有当前单元格为combox或者textbox.所以就只能取出此控件来
             Dim TB As DataGridViewTextBoxEditingControl = e.Control
-            RemoveHandler TB.KeyPress, AddressOf Cells11_KeyPress
-            AddHandler TB.KeyPress, AddressOf Cells11_KeyPress
+            RemoveHandler TB.KeyPress, AddressOf AliasCells_KeyPress
+            AddHandler TB.KeyPress, AddressOf AliasCells_KeyPress
         End If
     End Sub
 
-    Private Sub Cells11_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub AliasCells_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Me.DataGridView2.CurrentCell.ColumnIndex = 1 Then '别名列    可以输入数字0-9  *  #  "A"---"D", A=ABC, B=PQRS, C=DEF, D=GHI, *=JKL,  #=MNO
             ' Only digits, #, * and A to D in either case reach column 1 of DataGridView2.
             If Char.IsDigit(e.KeyChar) Or e.KeyChar = "#" Or e.KeyChar = "*" Or e.KeyChar = "A" Or e.KeyChar = "B" Or e.KeyChar = "C" Or e.KeyChar = "D" Or e.KeyChar = ChrW(Keys.Back) Or e.KeyChar = "a" Or e.KeyChar = "b" Or e.KeyChar = "c" Or e.KeyChar = "d" Then

@@ -37,9 +37,9 @@ Partial Public Class Form1
         resources.ApplyResources(Column亚音频解码, "Column亚音频解码")
         ' The current items are copied before the Clear below, so codes added beyond the standard
         ' list survive the language switch. A VB Collection starts at index 1, not 0.
-        Dim xxx_rs As New Collection
+        Dim OldItems_rs As New Collection
         For a = 0 To Column亚音频解码.Items.Count - 1
-            xxx_rs.Add(Column亚音频解码.Items(a))
+            OldItems_rs.Add(Column亚音频解码.Items(a))
         Next
         ' Only the item lists change here. Values already stored in grid cells keep their old
         ' text. A combo box cell whose value is not among its column's items raises the grid's
@@ -55,7 +55,7 @@ Partial Public Class Form1
                 ' the off word, is rebuilt in the new language, and the old remaining items are
                 ' put back after this Select. Whatever sat first is dropped, so the first item has
                 ' to be the off word. Only an empty column gets the full standard list.
-                If Not xxx_rs.Count = 0 Then
+                If Not OldItems_rs.Count = 0 Then
                     Column亚音频解码.Items.AddRange(New Object() {"关"})
                 Else
                     ' The full list runs in this order: the off word at index 0, the 50 numeric
@@ -104,7 +104,7 @@ Partial Public Class Form1
                 End If
             ' Only the off word differs from the zh-CHS branch.
             Case "en"
-                If Not xxx_rs.Count = 0 Then
+                If Not OldItems_rs.Count = 0 Then
                     Column亚音频解码.Items.AddRange(New Object() {"OFF"})
                 Else
                     Column亚音频解码.Items.AddRange(New Object() {"OFF",
@@ -149,7 +149,7 @@ Partial Public Class Form1
                 End If
             ' Only the off word differs from the zh-CHS branch.
             Case "zh-CHT"
-                If Not xxx_rs.Count = 0 Then
+                If Not OldItems_rs.Count = 0 Then
                     Column亚音频解码.Items.AddRange(New Object() {"關"})
                 Else
                     Column亚音频解码.Items.AddRange(New Object() {"關",
@@ -195,15 +195,15 @@ Partial Public Class Form1
         End Select
         ' The kept items go after the off word, in their old order. When the column was empty
         ' there is nothing to keep and the full list above stands.
-        If Not xxx_rs.Count = 0 Then
+        If Not OldItems_rs.Count = 0 Then
             '添加自定义亚音频码
-            For a = 1 To xxx_rs.Count - 1
-                ' The Collection is indexed from 1, so xxx_rs(a + 1) walks the old items 2 to
+            For a = 1 To OldItems_rs.Count - 1
+                ' The Collection is indexed from 1, so OldItems_rs(a + 1) walks the old items 2 to
                 ' Count and skips item 1, the old off word. Example: old items {"OFF", "67.0",
                 ' "D023N"} give Count 3, a = 1 and 2 read "67.0" and "D023N", and after a switch
                 ' to zh-CHS the list is {"关", "67.0", "D023N"}. With Count 1 the loop does not run
                 ' and only the new off word remains.
-                Column亚音频解码.Items.AddRange(New Object() {xxx_rs(a + 1)})
+                Column亚音频解码.Items.AddRange(New Object() {OldItems_rs(a + 1)})
             Next
         End If
 
@@ -212,16 +212,16 @@ Partial Public Class Form1
         resources.ApplyResources(Column亚音频编码, "Column亚音频编码")
         ' The same Collection is reused for the encode column. It still holds the decode column's
         ' items until this Clear.
-        xxx_rs.Clear()
+        OldItems_rs.Clear()
         ' The items are copied before the Clear below, as for the decode column.
         For a = 0 To Column亚音频编码.Items.Count - 1
-            xxx_rs.Add(Column亚音频编码.Items(a))
+            OldItems_rs.Add(Column亚音频编码.Items(a))
         Next
         Column亚音频编码.Items.Clear()
         ' This follows the same rule as the decode column, with the branches the other way round.
         ' A filled column keeps everything after its first item and gets only a new off word. An
         ' empty column gets the full list.
-        If Not xxx_rs.Count = 0 Then
+        If Not OldItems_rs.Count = 0 Then
             Select Case publicva.Language
                 Case "zh-CHS"
                     Column亚音频编码.Items.AddRange(New Object() {"关"})
@@ -231,10 +231,10 @@ Partial Public Class Form1
                     Column亚音频编码.Items.AddRange(New Object() {"關"})
             End Select
             '/*添加自定义亚音频码
-            For a = 1 To xxx_rs.Count - 1
+            For a = 1 To OldItems_rs.Count - 1
                 ' As in the decode column, the index is 1-based, so this reads old items 2 to
                 ' Count and skips the old off word.
-                Column亚音频编码.Items.AddRange(New Object() {xxx_rs(a + 1)})
+                Column亚音频编码.Items.AddRange(New Object() {OldItems_rs(a + 1)})
             Next
         Else
             ' This is the same full list as the decode column, with the off word first.

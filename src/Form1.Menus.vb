@@ -55,17 +55,17 @@ Partial Public Class Form1
     Private Sub DataGridView1_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView1.RowPostPaint
         ' The number uses the row header's fore color, so it keeps matching the header if that
         ' style changes.
-        Dim dis As Drawing.Brush = New SolidBrush(DataGridView1.RowHeadersDefaultCellStyle.ForeColor)
+        Dim NumberBrush As Drawing.Brush = New SolidBrush(DataGridView1.RowHeadersDefaultCellStyle.ForeColor)
         ' This draws the 1-based row number (row index 0 shows "1") over the row header, offset 10
         ' pixels right and 5 pixels down from the row's top-left corner.
-        e.Graphics.DrawString((e.RowIndex + 1).ToString, DataGridView1.DefaultCellStyle.Font, dis, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
-        dis.Dispose()
+        e.Graphics.DrawString((e.RowIndex + 1).ToString, DataGridView1.DefaultCellStyle.Font, NumberBrush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        NumberBrush.Dispose()
     End Sub
 
     Private Sub DataGridView2_RowPostPaint(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowPostPaintEventArgs) Handles DataGridView2.RowPostPaint
-        Dim dis As Drawing.Brush = New SolidBrush(DataGridView2.RowHeadersDefaultCellStyle.ForeColor)
-        e.Graphics.DrawString((e.RowIndex + 1).ToString, DataGridView2.DefaultCellStyle.Font, dis, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
-        dis.Dispose()
+        Dim NumberBrush As Drawing.Brush = New SolidBrush(DataGridView2.RowHeadersDefaultCellStyle.ForeColor)
+        e.Graphics.DrawString((e.RowIndex + 1).ToString, DataGridView2.DefaultCellStyle.Font, NumberBrush, e.RowBounds.Location.X + 10, e.RowBounds.Location.Y + 5)
+        NumberBrush.Dispose()
     End Sub
 
     Private Sub 读频RToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 读频RToolStripMenuItem.Click

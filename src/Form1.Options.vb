@@ -154,7 +154,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub DataGridView1_CellValidating(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellValidatingEventArgs) Handles DataGridView1.CellValidating
         Dim TEMP_Row As Integer = DataGridView1.CurrentCell.RowIndex
-        Dim StrValue As Double
+        Dim ToneValue As Double
         Dim DataStrValue As String
         '判断当前列是否是下拉框的项目
         If Not (DataGridView1.CurrentCell.ColumnIndex = 2 Or DataGridView1.CurrentCell.ColumnIndex = 3) Then Exit Sub
@@ -177,17 +177,17 @@ Partial Public Class Form1
             End If
         Else
             Try
-                StrValue = e.FormattedValue
+                ToneValue = e.FormattedValue
             Catch ex As Exception
                 Exit Sub
             End Try
             ' Analogue tones must lie from 15 to 254.1. Anything outside that range is not added.
-            If StrValue > 254.1 Or StrValue < 15 Then
+            If ToneValue > 254.1 Or ToneValue < 15 Then
                 DataStrValue = Column亚音频解码.Items.Item(0)
                 Exit Sub
             Else
                 ' Formatted with one decimal, so 67 becomes "67.0" and 88.5 stays "88.5".
-                DataStrValue = String.Format("{0:###.0}", StrValue)
+                DataStrValue = String.Format("{0:###.0}", ToneValue)
             End If
         End If
         '新输入的值没在列表里，将新的数据存储入cbb下拉框

@@ -55,7 +55,7 @@ Partial Public Class Form1
                     F_FreqRangChangMsg = True
                     RSR232_OverTime_Exit()
                     Dim J As Integer
-                    Dim polename(2) As String
+                    Dim RangeName(2) As String
 
                     ' The model range is packed one digit per nibble. For example, bytes 984..987
                     ' = 00 40 00 47 give "400-470MHz".
@@ -66,8 +66,8 @@ Partial Public Class Form1
 
                     Result += (Channel_Data_Byte(Temp_16BytePos + 0) And &HF0) >> 4                   'b55
 
-                    polename(0) = CStr(Result)
-                    polename(0) += "-"
+                    RangeName(0) = CStr(Result)
+                    RangeName(0) += "-"
 
                     Result = ((Channel_Data_Byte(Temp_16BytePos + 3) And &HF0) >> 4) * 100            'b54
 
@@ -75,11 +75,11 @@ Partial Public Class Form1
 
                     Result += (Channel_Data_Byte(Temp_16BytePos + 2) And &HF0) >> 4                   'b52
 
-                    polename(0) += CStr(Result)
-                    polename(0) += "MHz"
+                    RangeName(0) += CStr(Result)
+                    RangeName(0) += "MHz"
                     ' If the text is not among the items, IndexOf returns -1 and the selection is
                     ' cleared.
-                    ComboBox机型.SelectedIndex = ComboBox机型.Items.IndexOf(polename(0))
+                    ComboBox机型.SelectedIndex = ComboBox机型.Items.IndexOf(RangeName(0))
                     ' Cleared also when the range was already on screen and so raised no change.
                     F_FreqRangChangMsg = False
 

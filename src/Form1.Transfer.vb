@@ -467,9 +467,9 @@ Partial Public Class Form1
                 count = CType(c, ComboBox).Items.Count - 1
                 For index = 0 To count
                     If index <> 0 Then
-                        CType(c, ComboBox).Items(index) = res.GetString(CType(c, ComboBox).Name & ".Items" & CStr(index))
+                        CType(c, ComboBox).Items(index) = res.GetString(c.Name & ".Items" & CStr(index))
                     Else
-                        CType(c, ComboBox).Items(index) = res.GetString(CType(c, ComboBox).Name & ".Items")
+                        CType(c, ComboBox).Items(index) = res.GetString(c.Name & ".Items")
                     End If
 
                 Next
